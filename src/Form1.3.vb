@@ -30,7 +30,7 @@ Partial Public Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(120, 0)
+        Me.ClientSize = New System.Drawing.Size(120, 414)
         Me.Controls.Add(Me.CheckedListBox223)
         Me.Controls.Add(Me.CheckedListBox224)
         Me.Controls.Add(Me.CheckedListBox225)
