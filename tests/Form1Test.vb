@@ -11,7 +11,7 @@ Public Class Form1Test
         Xunit.Assert.Equal("Form1", form.Text)
         Xunit.Assert.Equal(489, form.Controls.Count)
         '
-        'Part1 builds Button1-4, CheckBox1-43 and CheckedListBox1-22; Parts 2 to 5 the rest
+        'InitializeComponent builds Button1-4, CheckBox1-43 and CheckedListBox1-22; Parts 2 to 5 the rest
         '
         AssertControls(form, "Button", 4, GetType(System.Windows.Forms.Button))
         AssertControls(form, "CheckBox", 259, GetType(System.Windows.Forms.CheckBox))
